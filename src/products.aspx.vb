@@ -1,0 +1,59 @@
+Public Class products
+    Inherits System.Web.UI.Page
+
+    ''' <summary>
+    ''' Runs on every request, postbacks included, and tints each colour item by using its own text
+    ''' as the CSS colour.
+    ''' </summary>
+    Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        For i = 0 To ddlColor.Items.Count - 1
+            ddlColor.Items(i).Attributes.Add("style", "color:" & ddlColor.Items(i).Text)
+        Next
+        ' Must run after the loop so these values replace the ones it set; needs at least nine
+        ' items or indexing throws.
+        ddlColor.Items(7).Attributes.Add("style", "color:#8e35ef")
+        ddlColor.Items(8).Attributes.Add("style", "color:#F660AB")
+    End Sub
+
+    Protected Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
+        Response.Redirect("products.aspx?search=" & txtSearch.Text & "#review")
+    End Sub
+
+    Protected Sub btnPowerSearch_Click(sender As Object, e As EventArgs) Handles btnPowerSearch.Click
+        Dim Sty As String
+        ' Each filter matches its placeholder by exact text; if the markup text changes, the
+        ' placeholder is sent as a filter value.
+        If ddlColor.Text = "---- เลือกสี ----" Then
+            Sty = ""
+        Else
+            Sty = "&Color=" & ddlColor.Text
+        End If
+        Dim Bran As String
+        If ddlBrand.Text = "---- ทุก ยี่ห้อ ----" Then
+            Bran = ""
+        Else
+            Bran = "&Brand=" & ddlBrand.Text
+        End If
+        Dim Style As String
+        If ddlStyle.Text = "--- ทุก Style ---" Then
+            Style = ""
+        Else
+            Style = "&Style=" & ddlStyle.Text
+        End If
+        Dim Siz As String
+        If ddlSize.Text = "---- ทุก ขนาด ----" Then
+            Siz = ""
+        Else
+            Siz = "&Size=" & ddlSize.Text
+        End If
+        Dim Statu As String
+        If ddlStatus.Text = "---- ทุก สถานะ ----" Then
+            Statu = ""
+        Else
+            Statu = "&Status=" & ddlStatus.Text
+        End If
+        ' Step is always sent, the other filters only when chosen, e.g.
+        ' "products.aspx?Power=1&Step=2&Brand=X#review".
+        Response.Redirect("products.aspx?Power=1&Step=" & ddlStep.Text & Sty & Bran & Style & Siz & Statu & "#review")
+    End Sub
+End Class
