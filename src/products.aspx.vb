@@ -16,7 +16,7 @@ Public Class products
     End Sub
 
     Protected Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
-        Response.Redirect("products.aspx?search=" & txtSearch.Text & "#review")
+        Response.Redirect("products.aspx?search=" & Server.UrlEncode(txtSearch.Text) & "#review")
     End Sub
 
     Protected Sub btnPowerSearch_Click(sender As Object, e As EventArgs) Handles btnPowerSearch.Click

@@ -7,12 +7,14 @@ Public Class ProductsTests
         Me.Site = site
     End Sub
 
-    <Fact>
-    Public Sub QuickSearchRedirectsWithTheTypedText()
+    <Theory>
+    <InlineData("sofa", "/products.aspx?search=sofa#review")>
+    <InlineData("R&B #1+50%", "/products.aspx?search=R%26B+%231%2b50%25#review")>
+    Public Sub QuickSearchRedirectsWithTheTypedText(text As String, expected As String)
         Dim response = Site.PostBack("products.aspx", New Dictionary(Of String, String) From {
-            {Field & "txtSearch", "sofa"}, {Field & "btnSearch", "Search"}})
+            {Field & "txtSearch", text}, {Field & "btnSearch", "Search"}})
         Assert.Equal(302, CInt(response.StatusCode))
-        Assert.Equal("/products.aspx?search=sofa#review", response.Headers.Location.OriginalString)
+        Assert.Equal(expected, response.Headers.Location.OriginalString)
     End Sub
 
     <Theory>
