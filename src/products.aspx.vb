@@ -20,19 +20,19 @@ Public Class products
     End Sub
 
     Protected Sub btnPowerSearch_Click(sender As Object, e As EventArgs) Handles btnPowerSearch.Click
-        Dim Sty As String
+        Dim Color As String
         ' Each filter matches its placeholder by exact text; if the markup text changes, the
         ' placeholder is sent as a filter value.
         If ddlColor.Text = "---- เลือกสี ----" Then
-            Sty = ""
+            Color = ""
         Else
-            Sty = "&Color=" & ddlColor.Text
+            Color = "&Color=" & ddlColor.Text
         End If
-        Dim Bran As String
+        Dim Brand As String
         If ddlBrand.Text = "---- ทุก ยี่ห้อ ----" Then
-            Bran = ""
+            Brand = ""
         Else
-            Bran = "&Brand=" & ddlBrand.Text
+            Brand = "&Brand=" & ddlBrand.Text
         End If
         Dim Style As String
         If ddlStyle.Text = "--- ทุก Style ---" Then
@@ -40,20 +40,20 @@ Public Class products
         Else
             Style = "&Style=" & ddlStyle.Text
         End If
-        Dim Siz As String
+        Dim Size As String
         If ddlSize.Text = "---- ทุก ขนาด ----" Then
-            Siz = ""
+            Size = ""
         Else
-            Siz = "&Size=" & ddlSize.Text
+            Size = "&Size=" & ddlSize.Text
         End If
-        Dim Statu As String
+        Dim Status As String
         If ddlStatus.Text = "---- ทุก สถานะ ----" Then
-            Statu = ""
+            Status = ""
         Else
-            Statu = "&Status=" & ddlStatus.Text
+            Status = "&Status=" & ddlStatus.Text
         End If
         ' Step is always sent, the other filters only when chosen, e.g.
         ' "products.aspx?Power=1&Step=2&Brand=X#review".
-        Response.Redirect("products.aspx?Power=1&Step=" & ddlStep.Text & Sty & Bran & Style & Siz & Statu & "#review")
+        Response.Redirect("products.aspx?Power=1&Step=" & ddlStep.Text & Color & Brand & Style & Size & Status & "#review")
     End Sub
 End Class
